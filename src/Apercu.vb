@@ -1,0 +1,3 @@
+Public Class Apercu
+
+End Class
