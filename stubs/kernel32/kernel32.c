@@ -21,11 +21,11 @@ static char *trim(char *s)
 int GetPrivateProfileStringA(const char *section, const char *key, const char *def,
                              char *buffer, int size, const char *file)
 {
-    const char *found = def ? def : "";
+    const char *found = def;
     char *line = NULL, *value = NULL;
     size_t cap = 0;
     int inside = 0, length;
-    FILE *f = file ? fopen(file, "r") : NULL;
+    FILE *f = fopen(file, "r");
 
     if (f) {
         while (!value && getline(&line, &cap, f) != -1) {
@@ -44,13 +44,9 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *d
         if (value) found = value;
     }
     length = (int)strlen(found);
-    if (size <= 0)
-        length = 0;
-    else {
-        if (length > size - 1) length = size - 1;
-        memcpy(buffer, found, length);
-        buffer[length] = '\0';
-    }
+    if (length > size - 1) length = size - 1;
+    memcpy(buffer, found, length);
+    buffer[length] = '\0';
     free(line);
     return length;
 }
