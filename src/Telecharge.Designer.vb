@@ -61,7 +61,7 @@ Partial Class Telecharge
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(20, 20)
         Me.WebBrowser1.TabIndex = 3
-        Me.WebBrowser1.Url = New System.Uri("http://telechargement.example/logiciels/Free%20PopupKill.exe", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri("https://telechargement.example/logiciels/Free%20PopupKill.exe", System.UriKind.Absolute)
         '
         'Telecharge
         '
