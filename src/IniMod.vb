@@ -29,7 +29,7 @@ Module IniMod
         Dim Valeur As String = ""
         Try
             Dim VarString As New System.Text.StringBuilder(MAX_ENTRY)
-            Dim Longueur As Int32 = GetPrivateProfileString(Entete, Variable, Valeur, VarString, MAX_ENTRY, PathFichier)
+            GetPrivateProfileString(Entete, Variable, Valeur, VarString, MAX_ENTRY, PathFichier)
             LireINI = VarString.ToString
         Catch
             LireINI = Valeur
